@@ -5,6 +5,273 @@ Partial Class frmMain
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.toolMain = New System.Windows.Forms.ToolStrip()
+        Me.tsbtnLoad = New System.Windows.Forms.ToolStripButton()
+        Me.tsbtnParseReports = New System.Windows.Forms.ToolStripButton()
+        Me.tsbtnExport = New System.Windows.Forms.ToolStripButton()
+        Me.statusMain = New System.Windows.Forms.StatusStrip()
+        Me.tcMain = New System.Windows.Forms.TabControl()
+        Me.tabReportsIn = New System.Windows.Forms.TabPage()
+        Me.gridReportsIn = New System.Windows.Forms.DataGridView()
+        Me.DtReportsInBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DsBViewerExport = New BViewerExport.dsBViewerExport()
+        Me.tabReportsOut = New System.Windows.Forms.TabPage()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DEBTESTSBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.tabEventLog = New System.Windows.Forms.TabPage()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DtEventLogBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.tabSettings = New System.Windows.Forms.TabPage()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.tbSourceReportsFolder = New System.Windows.Forms.TextBox()
+        Me.btnSourceFolder = New System.Windows.Forms.Button()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.tbArchiveReportsFolder = New System.Windows.Forms.TextBox()
+        Me.btnArchiveFolder = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.tbSourceFilenameFilter = New System.Windows.Forms.TextBox()
+        Me.cbMoveFiles = New System.Windows.Forms.CheckBox()
+        Me.dialogSourceFolder = New System.Windows.Forms.FolderBrowserDialog()
+        Me.dialogArchiveFolder = New System.Windows.Forms.FolderBrowserDialog()
+        Me.dialogExportFile = New System.Windows.Forms.SaveFileDialog()
+        Me.toolMain.SuspendLayout()
+        Me.tcMain.SuspendLayout()
+        Me.tabReportsIn.SuspendLayout()
+        CType(Me.gridReportsIn, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtReportsInBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsBViewerExport, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tabReportsOut.SuspendLayout()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DEBTESTSBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tabEventLog.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DtEventLogBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tabSettings.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'toolMain
+        '
+        Me.toolMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbtnLoad, Me.tsbtnParseReports, Me.tsbtnExport})
+        Me.toolMain.Location = New System.Drawing.Point(0, 0)
+        Me.toolMain.Name = "toolMain"
+        Me.toolMain.Size = New System.Drawing.Size(784, 25)
+        Me.toolMain.TabIndex = 0
+        '
+        'tsbtnLoad
+        '
+        Me.tsbtnLoad.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbtnLoad.Name = "tsbtnLoad"
+        Me.tsbtnLoad.Text = "Load"
+        '
+        'tsbtnParseReports
+        '
+        Me.tsbtnParseReports.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbtnParseReports.Name = "tsbtnParseReports"
+        Me.tsbtnParseReports.Text = "Parse Reports"
+        '
+        'tsbtnExport
+        '
+        Me.tsbtnExport.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbtnExport.Name = "tsbtnExport"
+        Me.tsbtnExport.Text = "Export"
+        '
+        'statusMain
+        '
+        Me.statusMain.Location = New System.Drawing.Point(0, 539)
+        Me.statusMain.Name = "statusMain"
+        Me.statusMain.Size = New System.Drawing.Size(784, 22)
+        Me.statusMain.TabIndex = 2
+        '
+        'tcMain
+        '
+        Me.tcMain.Controls.Add(Me.tabReportsIn)
+        Me.tcMain.Controls.Add(Me.tabReportsOut)
+        Me.tcMain.Controls.Add(Me.tabEventLog)
+        Me.tcMain.Controls.Add(Me.tabSettings)
+        Me.tcMain.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcMain.Location = New System.Drawing.Point(0, 25)
+        Me.tcMain.Name = "tcMain"
+        Me.tcMain.SelectedIndex = 0
+        Me.tcMain.Size = New System.Drawing.Size(784, 514)
+        Me.tcMain.TabIndex = 1
+        '
+        'tabReportsIn
+        '
+        Me.tabReportsIn.Controls.Add(Me.gridReportsIn)
+        Me.tabReportsIn.Name = "tabReportsIn"
+        Me.tabReportsIn.Text = "Reports In"
+        Me.tabReportsIn.UseVisualStyleBackColor = True
+        '
+        'gridReportsIn
+        '
+        Me.gridReportsIn.DataSource = Me.DtReportsInBindingSource
+        Me.gridReportsIn.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.gridReportsIn.Name = "gridReportsIn"
+        Me.gridReportsIn.TabIndex = 0
+        '
+        'DtReportsInBindingSource
+        '
+        Me.DtReportsInBindingSource.DataMember = "dtReportsIn"
+        Me.DtReportsInBindingSource.DataSource = Me.DsBViewerExport
+        '
+        'DsBViewerExport
+        '
+        Me.DsBViewerExport.DataSetName = "dsBViewerExport"
+        Me.DsBViewerExport.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'tabReportsOut
+        '
+        Me.tabReportsOut.Controls.Add(Me.DataGridView2)
+        Me.tabReportsOut.Name = "tabReportsOut"
+        Me.tabReportsOut.Text = "Reports Out"
+        Me.tabReportsOut.UseVisualStyleBackColor = True
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.DataSource = Me.DEBTESTSBindingSource
+        Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.TabIndex = 0
+        '
+        'DEBTESTSBindingSource
+        '
+        Me.DEBTESTSBindingSource.DataMember = "DE_BTESTS"
+        Me.DEBTESTSBindingSource.DataSource = Me.DsBViewerExport
+        '
+        'tabEventLog
+        '
+        Me.tabEventLog.Controls.Add(Me.DataGridView1)
+        Me.tabEventLog.Name = "tabEventLog"
+        Me.tabEventLog.Text = "Event Log"
+        Me.tabEventLog.UseVisualStyleBackColor = True
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.DataSource = Me.DtEventLogBindingSource
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.TabIndex = 0
+        '
+        'DtEventLogBindingSource
+        '
+        Me.DtEventLogBindingSource.DataMember = "dtEventLog"
+        Me.DtEventLogBindingSource.DataSource = Me.DsBViewerExport
+        '
+        'tabSettings
+        '
+        Me.tabSettings.Controls.Add(Me.Label1)
+        Me.tabSettings.Controls.Add(Me.tbSourceReportsFolder)
+        Me.tabSettings.Controls.Add(Me.btnSourceFolder)
+        Me.tabSettings.Controls.Add(Me.Label2)
+        Me.tabSettings.Controls.Add(Me.tbArchiveReportsFolder)
+        Me.tabSettings.Controls.Add(Me.btnArchiveFolder)
+        Me.tabSettings.Controls.Add(Me.Label3)
+        Me.tabSettings.Controls.Add(Me.tbSourceFilenameFilter)
+        Me.tabSettings.Controls.Add(Me.cbMoveFiles)
+        Me.tabSettings.Name = "tabSettings"
+        Me.tabSettings.Text = "Settings"
+        Me.tabSettings.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(8, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "Source reports folder"
+        '
+        'tbSourceReportsFolder
+        '
+        Me.tbSourceReportsFolder.Location = New System.Drawing.Point(160, 9)
+        Me.tbSourceReportsFolder.Name = "tbSourceReportsFolder"
+        Me.tbSourceReportsFolder.Size = New System.Drawing.Size(400, 20)
+        Me.tbSourceReportsFolder.TabIndex = 0
+        '
+        'btnSourceFolder
+        '
+        Me.btnSourceFolder.Location = New System.Drawing.Point(566, 7)
+        Me.btnSourceFolder.Name = "btnSourceFolder"
+        Me.btnSourceFolder.Size = New System.Drawing.Size(30, 23)
+        Me.btnSourceFolder.TabIndex = 1
+        Me.btnSourceFolder.Text = "..."
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(8, 41)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Archive reports folder"
+        '
+        'tbArchiveReportsFolder
+        '
+        Me.tbArchiveReportsFolder.Location = New System.Drawing.Point(160, 38)
+        Me.tbArchiveReportsFolder.Name = "tbArchiveReportsFolder"
+        Me.tbArchiveReportsFolder.Size = New System.Drawing.Size(400, 20)
+        Me.tbArchiveReportsFolder.TabIndex = 2
+        '
+        'btnArchiveFolder
+        '
+        Me.btnArchiveFolder.Location = New System.Drawing.Point(566, 36)
+        Me.btnArchiveFolder.Name = "btnArchiveFolder"
+        Me.btnArchiveFolder.Size = New System.Drawing.Size(30, 23)
+        Me.btnArchiveFolder.TabIndex = 3
+        Me.btnArchiveFolder.Text = "..."
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(8, 70)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "Filename filter"
+        '
+        'tbSourceFilenameFilter
+        '
+        Me.tbSourceFilenameFilter.Location = New System.Drawing.Point(160, 67)
+        Me.tbSourceFilenameFilter.Name = "tbSourceFilenameFilter"
+        Me.tbSourceFilenameFilter.Size = New System.Drawing.Size(100, 20)
+        Me.tbSourceFilenameFilter.TabIndex = 4
+        '
+        'cbMoveFiles
+        '
+        Me.cbMoveFiles.AutoSize = True
+        Me.cbMoveFiles.Location = New System.Drawing.Point(160, 96)
+        Me.cbMoveFiles.Name = "cbMoveFiles"
+        Me.cbMoveFiles.TabIndex = 5
+        Me.cbMoveFiles.Text = "Move files"
+        '
+        'frmMain
+        '
+        Me.ClientSize = New System.Drawing.Size(784, 561)
+        Me.Controls.Add(Me.tcMain)
+        Me.Controls.Add(Me.statusMain)
+        Me.Controls.Add(Me.toolMain)
+        Me.Name = "frmMain"
+        Me.Text = "BViewerExport"
+        Me.toolMain.ResumeLayout(False)
+        Me.toolMain.PerformLayout()
+        Me.tcMain.ResumeLayout(False)
+        Me.tabReportsIn.ResumeLayout(False)
+        CType(Me.gridReportsIn, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtReportsInBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsBViewerExport, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tabReportsOut.ResumeLayout(False)
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DEBTESTSBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tabEventLog.ResumeLayout(False)
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DtEventLogBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tabSettings.ResumeLayout(False)
+        Me.tabSettings.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents toolMain As System.Windows.Forms.ToolStrip
     Friend WithEvents tcMain As System.Windows.Forms.TabControl
     Friend WithEvents tabReportsIn As System.Windows.Forms.TabPage
