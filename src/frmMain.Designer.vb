@@ -110,6 +110,7 @@ Partial Class frmMain
         '
         'gridReportsIn
         '
+        Me.gridReportsIn.AllowUserToAddRows = False
         Me.gridReportsIn.DataSource = Me.DtReportsInBindingSource
         Me.gridReportsIn.Dock = System.Windows.Forms.DockStyle.Fill
         Me.gridReportsIn.Name = "gridReportsIn"
@@ -134,6 +135,7 @@ Partial Class frmMain
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.DataSource = Me.DEBTESTSBindingSource
         Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView2.Name = "DataGridView2"
@@ -153,6 +155,7 @@ Partial Class frmMain
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.DataSource = Me.DtEventLogBindingSource
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Name = "DataGridView1"
