@@ -74,7 +74,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnClearReports_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnClearReports_Click(sender As System.Object, e As System.EventArgs) Handles btnClearReports.Click
 
 
         Dim dirSource As New System.IO.DirectoryInfo(tbSourceReportsFolder.Text)

@@ -37,6 +37,7 @@ Partial Class frmMain
         Me.Label3 = New System.Windows.Forms.Label()
         Me.tbSourceFilenameFilter = New System.Windows.Forms.TextBox()
         Me.cbMoveFiles = New System.Windows.Forms.CheckBox()
+        Me.btnClearReports = New System.Windows.Forms.Button()
         Me.dialogSourceFolder = New System.Windows.Forms.FolderBrowserDialog()
         Me.dialogArchiveFolder = New System.Windows.Forms.FolderBrowserDialog()
         Me.dialogExportFile = New System.Windows.Forms.SaveFileDialog()
@@ -177,6 +178,7 @@ Partial Class frmMain
         Me.tabSettings.Controls.Add(Me.Label3)
         Me.tabSettings.Controls.Add(Me.tbSourceFilenameFilter)
         Me.tabSettings.Controls.Add(Me.cbMoveFiles)
+        Me.tabSettings.Controls.Add(Me.btnClearReports)
         Me.tabSettings.Name = "tabSettings"
         Me.tabSettings.Text = "Settings"
         Me.tabSettings.UseVisualStyleBackColor = True
@@ -246,6 +248,14 @@ Partial Class frmMain
         Me.cbMoveFiles.Name = "cbMoveFiles"
         Me.cbMoveFiles.TabIndex = 5
         Me.cbMoveFiles.Text = "Move files"
+        '
+        'btnClearReports
+        '
+        Me.btnClearReports.Location = New System.Drawing.Point(160, 125)
+        Me.btnClearReports.Name = "btnClearReports"
+        Me.btnClearReports.Size = New System.Drawing.Size(200, 23)
+        Me.btnClearReports.TabIndex = 6
+        Me.btnClearReports.Text = "Clear BViewer for the next exam"
         '
         'frmMain
         '
@@ -340,6 +350,7 @@ Partial Class frmMain
     Friend WithEvents GammaSettingDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GammaSettingDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents cbMoveFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents btnClearReports As System.Windows.Forms.Button
     Friend WithEvents ReaderLastNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents InitialsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PatientLastNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -120,7 +120,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnArchiveFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnArchiveFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnArchiveFolder.Click
         dialogArchiveFolder.SelectedPath = tbArchiveReportsFolder.Text
         If dialogArchiveFolder.ShowDialog() = Windows.Forms.DialogResult.OK Then
             tbArchiveReportsFolder.Text = dialogArchiveFolder.SelectedPath

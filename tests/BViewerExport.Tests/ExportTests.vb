@@ -1,8 +1,8 @@
 Public Class ExportTests
 
     ''' <summary>Answers the save dialog with a file name and the filter at filterIndex (1-based).</summary>
-    Private Shared Sub SaveAs(ByVal fileName As String, ByVal filterIndex As Integer)
-        OpenForm.AnswerNextModal(
+    Private Shared Sub SaveAs(ByVal open As OpenForm, ByVal fileName As String, ByVal filterIndex As Integer)
+        open.AnswerNextModal(
             Sub(dialog)
                 Dim boxes = OpenForm.ControlsOf(dialog).OfType(Of ComboBox)().Where(Function(box) box.GetType() Is GetType(ComboBox)).ToList()
                 Dim filterBox = boxes.Single(Function(box) box.Items.Count = 2)
@@ -21,7 +21,7 @@ Public Class ExportTests
             Dim columns = open.Form.DsBViewerExport.DE_BTESTS.Columns.Cast(Of DataColumn)().Select(Function(column) column.ColumnName)
 
             Dim tabFile = Path.Combine(open.Folder, "export.txt")
-            SaveAs(tabFile, 1)
+            SaveAs(open, tabFile, 1)
             open.Form.tsbtnExport.PerformClick()
             Dim lines = File.ReadAllLines(tabFile)
             Assert.Equal(4, lines.Length)
@@ -31,7 +31,7 @@ Public Class ExportTests
             Assert.Contains(lines, Function(line) line.Contains(ControlChars.Tab & """Old rib fracture, healed""" & ControlChars.Tab))
 
             Dim commaFile = Path.Combine(open.Folder, "export.csv")
-            SaveAs(commaFile, 2)
+            SaveAs(open, commaFile, 2)
             open.Form.tsbtnExport.PerformClick()
             lines = File.ReadAllLines(commaFile)
             Assert.Equal(4, lines.Length)

@@ -56,7 +56,7 @@ Public Class LoadTests
         Using open As New OpenForm()
             open.Form.tbSourceReportsFolder.Text = Path.Combine(open.Folder, "missing")
             Dim caption As String = Nothing
-            OpenForm.AnswerNextModal(Sub(box)
+            open.AnswerNextModal(Sub(box)
                                          caption = box.Text
                                          box.Close()
                                      End Sub)

@@ -9,6 +9,7 @@ Friend NotInheritable Class OpenForm
     Public ReadOnly Source As String = Path.Combine(Folder, "source")
     Public ReadOnly Archive As String = Path.Combine(Folder, "archive")
     Public ReadOnly Form As New BViewerExport.frmMain()
+    Private answerTimer As Timer
 
     Public Sub New()
         Directory.CreateDirectory(Source)
@@ -53,16 +54,19 @@ Friend NotInheritable Class OpenForm
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If answerTimer IsNot Nothing Then answerTimer.Dispose()
         Form.Close()
         Directory.Delete(Folder, True)
     End Sub
 
     ''' <summary>
     ''' Runs answer on the next modal window (message box or dialog) from a timer on this thread,
-    ''' so that the click which opens the window can return once answer has closed it.
+    ''' so that the click which opens the window can return once answer has closed it. A timer
+    ''' whose window never opened stops when the form is disposed.
     ''' </summary>
-    Public Shared Sub AnswerNextModal(ByVal answer As Action(Of Form))
+    Public Sub AnswerNextModal(ByVal answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
+        answerTimer = timer
         AddHandler timer.Tick,
             Sub()
                 For Each window As Form In Application.OpenForms
