@@ -6,8 +6,9 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Builds one DE_BTESTS row per dtReportsIn row. Most coded columns are stored as strings of
-    ''' binary digits and are parsed in base 2. Any character other than 0 or 1, or too many digits
-    ''' for the target type, throws and ends the loop.
+    ''' binary digits and are parsed in base 2, with a "0" put in front so that a blank field (null or
+    ''' empty) reads as no bits set. Any character other than 0 or 1, or too many digits for the
+    ''' target type, throws and ends the loop.
     ''' </summary>
     Private Sub Convert_AXT_BTests()
 
@@ -69,7 +70,7 @@ Partial Public Class frmMain
 
             ' Flags 1, 2 and 4 give A, B and P. If several are set, the later test wins, so P
             ' outranks B and B outranks A. No bits set leaves READ_TYPE unassigned.
-            Dim mreadtype As UInt16 = Convert.ToUInt16(nrow.Item("TypeOfReading").ToString, 2)
+            Dim mreadtype As UInt16 = Convert.ToUInt16("0" & nrow.Item("TypeOfReading").ToString, 2)
             If (mreadtype And &H1) > 0 _
                 Then newrow.READ_TYPE = "A"
             If (mreadtype And &H2) > 0 _
@@ -80,7 +81,7 @@ Partial Public Class frmMain
 
             ' Bits 1 to 8 give quality grades 1 to 4, and the highest set grade wins. Bits &H10 to
             ' &H4000 are independent defect flags. Each yields "Y" and is never written as "N".
-            Dim mfilmquality As UInt16 = Convert.ToUInt16(nrow.Item("ImageQuality").ToString, 2)
+            Dim mfilmquality As UInt16 = Convert.ToUInt16("0" & nrow.Item("ImageQuality").ToString, 2)
             If (mfilmquality And &H1) > 0 _
                 Then newrow.FILM_QUALITY = "1"
             If (mfilmquality And &H2) > 0 _
@@ -117,19 +118,20 @@ Partial Public Class frmMain
 
             ' Parsed as 32 bits and then narrowed. A value above 65535 throws on the CUShort
             ' conversion.
-            Dim mq2 As UInt16 = CUShort(Convert.ToUInt32(nrow.Item("AnyParenchymalAbnorm").ToString, 2))
-            ' 1 maps to Y, 0 to N and 2 to an empty string. Any other value leaves Q2A unassigned.
+            Dim mq2 As UInt16 = CUShort(Convert.ToUInt32("0" & nrow.Item("AnyParenchymalAbnorm").ToString, 2))
+            ' 1 maps to Y, 0 to N and 2 to an empty string. A blank field or any other value leaves
+            ' Q2A unassigned.
             If (mq2 = 1) Then
                 newrow.Q2A = "Y"
             End If
-            If (mq2 = 0) Then
+            If (mq2 = 0) And nrow.Item("AnyParenchymalAbnorm").ToString <> "" Then
                 newrow.Q2A = "N"
             End If
             If (mq2 = 2) Then
                 newrow.Q2A = ""
             End If
 
-            Dim mq2asy As UInt32 = Convert.ToUInt32(nrow.Item("ParenchymalAbnormalities").ToString, 2)
+            Dim mq2asy As UInt32 = Convert.ToUInt32("0" & nrow.Item("ParenchymalAbnormalities").ToString, 2)
             ' The low nibble holds a code, not independent flags, and the tests overlap, so their
             ' order matters and the last match wins. Code 3 (binary 11) matches &H1, &H2 and &H3,
             ' giving P, then Q, then R. Code 5 (101) matches &H1, &H4 and &H5 and ends as T. Code
@@ -185,18 +187,18 @@ Partial Public Class frmMain
             If (mq2asy And &H300000) = &H300000 Then newrow.LARGE_OPAC_STAGE = "B"
             If (mq2asy And &H400000) = &H400000 Then newrow.LARGE_OPAC_STAGE = "C"
 
-            Dim mq3 As UInt16 = Convert.ToUInt16(nrow.Item("AnyPleuralAbnormalities").ToString, 2)
+            Dim mq3 As UInt16 = Convert.ToUInt16("0" & nrow.Item("AnyPleuralAbnormalities").ToString, 2)
             If (mq3 = 1) Then
                 newrow.Q3A = "Y"
             End If
-            If (mq3 = 0) Then
+            If (mq3 = 0) And nrow.Item("AnyPleuralAbnormalities").ToString <> "" Then
                 newrow.Q3A = "N"
             End If
             If (mq3 = 2) Then
                 newrow.Q3A = ""
             End If
 
-            ureadrowq3 = Convert.ToUInt16(nrow.Item("PleuralPlaqueSites").ToString, 2)
+            ureadrowq3 = Convert.ToUInt16("0" & nrow.Item("PleuralPlaqueSites").ToString, 2)
             ' Bit 1 is O, 2 is R and 4 is L, and the last set bit wins. The combined check must
             ' stay last so that R plus L becomes "RL" instead of "L". If O and R are both set, the
             ' result is R.
@@ -224,7 +226,7 @@ Partial Public Class frmMain
 
             ' The variable is reused here for calcification sites. The same variable is reassigned
             ' again for diffuse calcification, so its earlier value is never carried over.
-            ureadrowq2 = Convert.ToUInt16(nrow.Item("PleuralCalcificationSites").ToString, 2)
+            ureadrowq2 = Convert.ToUInt16("0" & nrow.Item("PleuralCalcificationSites").ToString, 2)
             If (ureadrowq2 And &H1) > 0 Then newrow.PLEURAL_CALC_PROFILE = "O"
             If (ureadrowq2 And &H2) > 0 Then newrow.PLEURAL_CALC_PROFILE = "R"
             If (ureadrowq2 And &H4) > 0 Then newrow.PLEURAL_CALC_PROFILE = "L"
@@ -245,7 +247,7 @@ Partial Public Class frmMain
             If (ureadrowq2 And &H4000) > 0 Then newrow.PLEURAL_CALC_OTHER = "L"
             If ((ureadrowq2 And &H4000) > 0 And (ureadrowq2 And &H2000) > 0) Then newrow.PLEURAL_CALC_OTHER = "RL"
 
-            ureadrowq2_R_L_Both = Convert.ToUInt16(nrow.Item("PlaqueExtent").ToString, 2)
+            ureadrowq2_R_L_Both = Convert.ToUInt16("0" & nrow.Item("PlaqueExtent").ToString, 2)
             ' The low byte describes the right side: bit 1 is O, bit 2 is R, and bits &H10 to &H40
             ' give extent 1 to 3. The left side uses the same layout shifted by 8 bits. Within a
             ' group, the highest set bit wins.
@@ -261,7 +263,7 @@ Partial Public Class frmMain
             If (ureadrowq2_R_L_Both And &H2000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "2"
             If (ureadrowq2_R_L_Both And &H4000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "3"
 
-            Dim upscr As UInt16 = Convert.ToUInt16(nrow.Item("PlaqueWidth").ToString, 2)
+            Dim upscr As UInt16 = Convert.ToUInt16("0" & nrow.Item("PlaqueWidth").ToString, 2)
             ' Same right/left byte layout as plaque extent, with width letters A to C in place of
             ' 1 to 3.
             If (upscr And &H1) > 0 Then newrow.PLEURAL_WIDTH_R = "O"
@@ -275,7 +277,7 @@ Partial Public Class frmMain
             If (upscr And &H2000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "B"
             If (upscr And &H4000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "C"
 
-            ureadrowq3_R_L_Both = Convert.ToUInt16(nrow.Item("CostophrenicAngleOblit").ToString, 2)
+            ureadrowq3_R_L_Both = Convert.ToUInt16("0" & nrow.Item("CostophrenicAngleOblit").ToString, 2)
             ' 1 maps to N, 2 to R and 4 to L. When both R and L are set, the result is "RL", so
             ' the combined test must run last.
             If (ureadrowq3_R_L_Both And &H1) > 0 Then newrow.Q3C = "N"
@@ -286,7 +288,7 @@ Partial Public Class frmMain
 
             ' Diffuse thickening uses only the profile and face groups of the site layout.
             ' Diaphragm and other-site bits, if present, are ignored.
-            ureadrowq3_R_L_Both_Diffuse = Convert.ToUInt16(nrow.Item("PleuralThickeningSites").ToString, 2)
+            ureadrowq3_R_L_Both_Diffuse = Convert.ToUInt16("0" & nrow.Item("PleuralThickeningSites").ToString, 2)
             If (ureadrowq3_R_L_Both_Diffuse And &H1) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "O"
             If (ureadrowq3_R_L_Both_Diffuse And &H2) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "R"
             If (ureadrowq3_R_L_Both_Diffuse And &H4) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "L"
@@ -298,7 +300,7 @@ Partial Public Class frmMain
             If (ureadrowq3_R_L_Both_Diffuse And &H40) > 0 Then newrow.DIFFUSE_SITE_FACE = "L"
             If ((ureadrowq3_R_L_Both_Diffuse And &H40) > 0 And (ureadrowq3_R_L_Both_Diffuse And &H20) > 0) Then newrow.DIFFUSE_SITE_FACE = "RL"
 
-            ureadrowq2 = Convert.ToUInt16(nrow.Item("ThickenCalcificationSites").ToString, 2)
+            ureadrowq2 = Convert.ToUInt16("0" & nrow.Item("ThickenCalcificationSites").ToString, 2)
             If (ureadrowq2 And &H1) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "O"
             If (ureadrowq2 And &H2) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "R"
             If (ureadrowq2 And &H4) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "L"
@@ -310,7 +312,7 @@ Partial Public Class frmMain
             If ((ureadrowq2 And &H40) > 0 And (ureadrowq2 And &H20) > 0) Then newrow.DIFFUSE_CALC_FACE = "RL"
 
 
-            Dim umpcr As UInt16 = Convert.ToUInt16(nrow.Item("ThickeningExtent").ToString, 2)
+            Dim umpcr As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningExtent").ToString, 2)
             ' Right/left byte layout as for plaque extent, applied to diffuse thickening.
             If (umpcr And &H1) > 0 Then newrow.DIFFUSE_EXTENT_R = "O"
             If (umpcr And &H2) > 0 Then newrow.DIFFUSE_EXTENT_R = "R"
@@ -324,7 +326,7 @@ Partial Public Class frmMain
             If (umpcr And &H4000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "3"
 
 
-            Dim umpcrwidth As UInt16 = Convert.ToUInt16(nrow.Item("ThickeningWidth").ToString, 2)
+            Dim umpcrwidth As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningWidth").ToString, 2)
             If (umpcrwidth And &H1) > 0 Then newrow.DIFFUSE_WIDTH_R = "O"
             If (umpcrwidth And &H2) > 0 Then newrow.DIFFUSE_WIDTH_R = "R"
             If (umpcrwidth And &H10) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "A"
@@ -337,13 +339,13 @@ Partial Public Class frmMain
             If (umpcrwidth And &H4000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "C"
 
 
-            ' Coded like Q2A: 1 maps to Y, 0 to N and 2 to an empty string. Other values leave Q4A
-            ' unassigned. Q4A is set independently of OTHER_DISEASES.
-            Dim mOtherabnormality As UInt16 = Convert.ToUInt16(nrow.Item("AnyOtherAbnormalities").ToString, 2)
+            ' Coded like Q2A: 1 maps to Y, 0 to N and 2 to an empty string. A blank field or other
+            ' values leave Q4A unassigned. Q4A is set independently of OTHER_DISEASES.
+            Dim mOtherabnormality As UInt16 = Convert.ToUInt16("0" & nrow.Item("AnyOtherAbnormalities").ToString, 2)
             If (mOtherabnormality = 1) Then
                 newrow.Q4A = "Y"
             End If
-            If (mOtherabnormality = 0) Then
+            If (mOtherabnormality = 0) And nrow.Item("AnyOtherAbnormalities").ToString <> "" Then
                 newrow.Q4A = "N"
             End If
             If (mOtherabnormality = 2) Then
@@ -352,7 +354,7 @@ Partial Public Class frmMain
 
             ' UInt32 is needed because the symbol flags reach bit 27 (&H8000000). Each set bit
             ' yields "Y". Clear bits leave the column unassigned rather than "N".
-            Dim ubt As UInt32 = Convert.ToUInt32(nrow.Item("OtherSymbols").ToString, 2)
+            Dim ubt As UInt32 = Convert.ToUInt32("0" & nrow.Item("OtherSymbols").ToString, 2)
             If (ubt And &H1) > 0 Then newrow.OTHER_SYMBOLS_AA = "Y"
             If (ubt And &H2) > 0 Then newrow.OTHER_SYMBOLS_AT = "Y"
             If (ubt And &H4) > 0 Then newrow.OTHER_SYMBOLS_AX = "Y"
@@ -391,7 +393,7 @@ Partial Public Class frmMain
 
                 ' Only bits &H40000 and &H80000 are read. If both are set, N wins because its test
                 ' runs second. If neither is set, the empty string stays.
-                Dim mseedr As UInt32 = Convert.ToUInt32(nrow.Item("PhysicianNotificationStatus").ToString, 2)
+                Dim mseedr As UInt32 = Convert.ToUInt32("0" & nrow.Item("PhysicianNotificationStatus").ToString, 2)
                 newrow.SEE_DR = ""
                 If (mseedr And &H40000) > 0 _
                     Then newrow.SEE_DR = "Y"
@@ -401,7 +403,7 @@ Partial Public Class frmMain
 
             ' UInt32 covers flags up to bit 17 (&H20000). Each set bit yields "Y" for its disease
             ' column.
-            Dim uOt As UInt32 = Convert.ToUInt32(nrow.Item("OtherAbnormalities").ToString, 2)
+            Dim uOt As UInt32 = Convert.ToUInt32("0" & nrow.Item("OtherAbnormalities").ToString, 2)
             If (uOt And &H1) > 0 Then newrow.OTHER_DISEASES_EVENTRATION = "Y"
             If (uOt And &H2) > 0 Then newrow.OTHER_DISEASES_HIATAL_HERNIA = "Y"
             If (uOt And &H4) > 0 Then newrow.OTHER_DISEASES_BRONCHOVASCULAR = "Y"

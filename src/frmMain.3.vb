@@ -36,10 +36,10 @@ Partial Public Class frmMain
 
                     If Not IsDBNull(row(col.ColumnName)) Then
                         val = CType(row(col.ColumnName), String)
-                        ' Quoting depends only on a comma in the value, whatever the separator, so
-                        ' tab output gets quotes too.
-                        If val.IndexOf(",") >= 0 Then
-                            builder.Append(sep).Append(ControlChars.Quote).Append(val).Append(ControlChars.Quote)
+                        ' A value holding a comma, the separator, a quote or a line break is quoted,
+                        ' with its quotes doubled, whatever the separator, so tab output gets quotes too.
+                        If val.IndexOfAny(("," & sepChar & ControlChars.Quote & ControlChars.CrLf).ToCharArray()) >= 0 Then
+                            builder.Append(sep).Append(ControlChars.Quote).Append(val.Replace(ControlChars.Quote, ControlChars.Quote & ControlChars.Quote)).Append(ControlChars.Quote)
                         Else
                             builder.Append(sep).Append(val)
                         End If

@@ -23,9 +23,10 @@ Partial Public Class frmMain
             Dim fiFile As FileInfo
             For Each fiFile In aryFiles
                 ' Each file has its own handler so one bad file does not stop the rest.
+                Dim oSR As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
                 Try
                     'Helpful link http://www.xtremevbtalk.com/showthread.php?t=365970
-                    Dim oSR As New Microsoft.VisualBasic.FileIO.TextFieldParser(fiFile.FullName)
+                    oSR = New Microsoft.VisualBasic.FileIO.TextFieldParser(fiFile.FullName)
                     oSR.TextFieldType = FileIO.FieldType.Delimited
                     oSR.Delimiters = New String() {","}
                     Dim arySourceHeader As String()
@@ -92,6 +93,8 @@ Partial Public Class frmMain
                     DsBViewerExport.dtEventLog.AdddtEventLogRow("File loaded.", fiFile.Name)
 
                 Catch Exception As Exception
+                    ' A failure before the Close above must not leave the file held open.
+                    If oSR IsNot Nothing Then oSR.Close()
                     DsBViewerExport.dtEventLog.AdddtEventLogRow("Error: " & Exception.Message, fiFile.Name)
                 End Try
             Next

@@ -61,6 +61,23 @@ Public Class ParseTests
     End Sub
 
     <Fact>
+    Public Sub ABlankCodedFieldLeavesItsColumnsUnsetAndTheOtherReportsParse()
+        Using open As New OpenForm()
+            open.WriteReport("a.csv", "PatientID=a", "TypeOfReading=", "AnyParenchymalAbnorm=", "OtherSymbols=")
+            open.WriteReport("b.csv", "PatientID=b")
+            open.Form.tsbtnLoad.PerformClick()
+            open.Form.tsbtnParseReports.PerformClick()
+
+            Dim a = Parsed(open, "a")
+            Assert.True(a.IsREAD_TYPENull())
+            Assert.True(a.IsQ2ANull())
+            Assert.True(a.IsOTHER_SYMBOLS_AANull())
+            Assert.Equal("N", a.Q3A)
+            Assert.Equal("A", Parsed(open, "b").READ_TYPE)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnUnparseableDateIsLeftUnset()
         Using open As New OpenForm()
             open.WriteReport("a.csv", "DateOfRadiograph=not a date", "DateOfReading=2026-03-05")
