@@ -18,18 +18,18 @@ Partial Public Class frmMain
 
         Dim nrow As dsBViewerExport.dtReportsInRow
         Dim newrow As dsBViewerExport.DE_BTESTSRow
-        Dim ureadrowq2 As UInt16
-        Dim ureadrowq3 As UInt16
-        Dim ureadrowq2_R_L_Both As UInt16
-        Dim ureadrowq3_R_L_Both As UInt16
-        Dim ureadrowq3_R_L_Both_Diffuse As UInt16
+        Dim uCalcificationSites As UInt16
+        Dim uPlaqueSites As UInt16
+        Dim uPlaqueExtent As UInt16
+        Dim uCostophrenicAngle As UInt16
+        Dim uThickeningSites As UInt16
 
         For Each nrow In DsBViewerExport.dtReportsIn.Rows
-            ureadrowq2 = CType(0, UInt16)
-            ureadrowq3 = CType(0, UInt16)
-            ureadrowq2_R_L_Both = CType(0, UInt16)
-            ureadrowq3_R_L_Both = CType(0, UInt16)
-            ureadrowq3_R_L_Both_Diffuse = CType(0, UInt16)
+            uCalcificationSites = 0
+            uPlaqueSites = 0
+            uPlaqueExtent = 0
+            uCostophrenicAngle = 0
+            uThickeningSites = 0
             newrow = DsBViewerExport.DE_BTESTS.NewDE_BTESTSRow()
             ' ToString turns DBNull into an empty string, so missing text columns are exported as
             ' empty strings, not nulls.
@@ -198,145 +198,145 @@ Partial Public Class frmMain
                 newrow.Q3A = ""
             End If
 
-            ureadrowq3 = Convert.ToUInt16("0" & nrow.Item("PleuralPlaqueSites").ToString, 2)
+            uPlaqueSites = Convert.ToUInt16("0" & nrow.Item("PleuralPlaqueSites").ToString, 2)
             ' Bit 1 is O, 2 is R and 4 is L, and the last set bit wins. The combined check must
             ' stay last so that R plus L becomes "RL" instead of "L". If O and R are both set, the
             ' result is R.
-            If (ureadrowq3 And &H1) > 0 Then newrow.PLEURAL_SITE_PROFILE = "O"
-            If (ureadrowq3 And &H2) > 0 Then newrow.PLEURAL_SITE_PROFILE = "R"
-            If (ureadrowq3 And &H4) > 0 Then newrow.PLEURAL_SITE_PROFILE = "L"
-            If ((ureadrowq3 And &H4) > 0 And (ureadrowq3 And &H2) > 0) Then newrow.PLEURAL_SITE_PROFILE = "RL"
+            If (uPlaqueSites And &H1) > 0 Then newrow.PLEURAL_SITE_PROFILE = "O"
+            If (uPlaqueSites And &H2) > 0 Then newrow.PLEURAL_SITE_PROFILE = "R"
+            If (uPlaqueSites And &H4) > 0 Then newrow.PLEURAL_SITE_PROFILE = "L"
+            If ((uPlaqueSites And &H4) > 0 And (uPlaqueSites And &H2) > 0) Then newrow.PLEURAL_SITE_PROFILE = "RL"
 
             ' The face group uses the profile layout shifted left by 4 bits. Diaphragm uses a
             ' shift of 8 and other sites a shift of 12.
-            If (ureadrowq3 And &H10) > 0 Then newrow.PLEURAL_SITE_FACE = "O"
-            If (ureadrowq3 And &H20) > 0 Then newrow.PLEURAL_SITE_FACE = "R"
-            If (ureadrowq3 And &H40) > 0 Then newrow.PLEURAL_SITE_FACE = "L"
-            If ((ureadrowq3 And &H40) > 0 And (ureadrowq3 And &H20) > 0) Then newrow.PLEURAL_SITE_FACE = "RL"
+            If (uPlaqueSites And &H10) > 0 Then newrow.PLEURAL_SITE_FACE = "O"
+            If (uPlaqueSites And &H20) > 0 Then newrow.PLEURAL_SITE_FACE = "R"
+            If (uPlaqueSites And &H40) > 0 Then newrow.PLEURAL_SITE_FACE = "L"
+            If ((uPlaqueSites And &H40) > 0 And (uPlaqueSites And &H20) > 0) Then newrow.PLEURAL_SITE_FACE = "RL"
 
-            If (ureadrowq3 And &H100) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "O"
-            If (ureadrowq3 And &H200) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "R"
-            If (ureadrowq3 And &H400) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "L"
-            If ((ureadrowq3 And &H400) > 0 And (ureadrowq3 And &H200) > 0) Then newrow.PLEURAL_SITE_DIAPHRAGM = "RL"
+            If (uPlaqueSites And &H100) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "O"
+            If (uPlaqueSites And &H200) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "R"
+            If (uPlaqueSites And &H400) > 0 Then newrow.PLEURAL_SITE_DIAPHRAGM = "L"
+            If ((uPlaqueSites And &H400) > 0 And (uPlaqueSites And &H200) > 0) Then newrow.PLEURAL_SITE_DIAPHRAGM = "RL"
 
-            If (ureadrowq3 And &H1000) > 0 Then newrow.PLEURAL_SITE_OTHER = "O"
-            If (ureadrowq3 And &H2000) > 0 Then newrow.PLEURAL_SITE_OTHER = "R"
-            If (ureadrowq3 And &H4000) > 0 Then newrow.PLEURAL_SITE_OTHER = "L"
-            If ((ureadrowq3 And &H4000) > 0 And (ureadrowq3 And &H2000) > 0) Then newrow.PLEURAL_SITE_OTHER = "RL"
+            If (uPlaqueSites And &H1000) > 0 Then newrow.PLEURAL_SITE_OTHER = "O"
+            If (uPlaqueSites And &H2000) > 0 Then newrow.PLEURAL_SITE_OTHER = "R"
+            If (uPlaqueSites And &H4000) > 0 Then newrow.PLEURAL_SITE_OTHER = "L"
+            If ((uPlaqueSites And &H4000) > 0 And (uPlaqueSites And &H2000) > 0) Then newrow.PLEURAL_SITE_OTHER = "RL"
 
-            ' The variable is reused here for calcification sites. The same variable is reassigned
-            ' again for diffuse calcification, so its earlier value is never carried over.
-            ureadrowq2 = Convert.ToUInt16("0" & nrow.Item("PleuralCalcificationSites").ToString, 2)
-            If (ureadrowq2 And &H1) > 0 Then newrow.PLEURAL_CALC_PROFILE = "O"
-            If (ureadrowq2 And &H2) > 0 Then newrow.PLEURAL_CALC_PROFILE = "R"
-            If (ureadrowq2 And &H4) > 0 Then newrow.PLEURAL_CALC_PROFILE = "L"
-            If ((ureadrowq2 And &H4) > 0 And (ureadrowq2 And &H2) > 0) Then newrow.PLEURAL_CALC_PROFILE = "RL"
+            ' The same variable is reassigned below for diffuse calcification, so its value here is
+            ' never carried over.
+            uCalcificationSites = Convert.ToUInt16("0" & nrow.Item("PleuralCalcificationSites").ToString, 2)
+            If (uCalcificationSites And &H1) > 0 Then newrow.PLEURAL_CALC_PROFILE = "O"
+            If (uCalcificationSites And &H2) > 0 Then newrow.PLEURAL_CALC_PROFILE = "R"
+            If (uCalcificationSites And &H4) > 0 Then newrow.PLEURAL_CALC_PROFILE = "L"
+            If ((uCalcificationSites And &H4) > 0 And (uCalcificationSites And &H2) > 0) Then newrow.PLEURAL_CALC_PROFILE = "RL"
 
-            If (ureadrowq2 And &H10) > 0 Then newrow.PLEURAL_CALC_FACE = "O"
-            If (ureadrowq2 And &H20) > 0 Then newrow.PLEURAL_CALC_FACE = "R"
-            If (ureadrowq2 And &H40) > 0 Then newrow.PLEURAL_CALC_FACE = "L"
-            If ((ureadrowq2 And &H40) > 0 And (ureadrowq2 And &H20) > 0) Then newrow.PLEURAL_CALC_FACE = "RL"
+            If (uCalcificationSites And &H10) > 0 Then newrow.PLEURAL_CALC_FACE = "O"
+            If (uCalcificationSites And &H20) > 0 Then newrow.PLEURAL_CALC_FACE = "R"
+            If (uCalcificationSites And &H40) > 0 Then newrow.PLEURAL_CALC_FACE = "L"
+            If ((uCalcificationSites And &H40) > 0 And (uCalcificationSites And &H20) > 0) Then newrow.PLEURAL_CALC_FACE = "RL"
 
-            If (ureadrowq2 And &H100) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "O"
-            If (ureadrowq2 And &H200) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "R"
-            If (ureadrowq2 And &H400) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "L"
-            If ((ureadrowq2 And &H400) > 0 And (ureadrowq2 And &H200) > 0) Then newrow.PLEURAL_CALC_DIAPHRAGM = "RL"
+            If (uCalcificationSites And &H100) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "O"
+            If (uCalcificationSites And &H200) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "R"
+            If (uCalcificationSites And &H400) > 0 Then newrow.PLEURAL_CALC_DIAPHRAGM = "L"
+            If ((uCalcificationSites And &H400) > 0 And (uCalcificationSites And &H200) > 0) Then newrow.PLEURAL_CALC_DIAPHRAGM = "RL"
 
-            If (ureadrowq2 And &H1000) > 0 Then newrow.PLEURAL_CALC_OTHER = "O"
-            If (ureadrowq2 And &H2000) > 0 Then newrow.PLEURAL_CALC_OTHER = "R"
-            If (ureadrowq2 And &H4000) > 0 Then newrow.PLEURAL_CALC_OTHER = "L"
-            If ((ureadrowq2 And &H4000) > 0 And (ureadrowq2 And &H2000) > 0) Then newrow.PLEURAL_CALC_OTHER = "RL"
+            If (uCalcificationSites And &H1000) > 0 Then newrow.PLEURAL_CALC_OTHER = "O"
+            If (uCalcificationSites And &H2000) > 0 Then newrow.PLEURAL_CALC_OTHER = "R"
+            If (uCalcificationSites And &H4000) > 0 Then newrow.PLEURAL_CALC_OTHER = "L"
+            If ((uCalcificationSites And &H4000) > 0 And (uCalcificationSites And &H2000) > 0) Then newrow.PLEURAL_CALC_OTHER = "RL"
 
-            ureadrowq2_R_L_Both = Convert.ToUInt16("0" & nrow.Item("PlaqueExtent").ToString, 2)
+            uPlaqueExtent = Convert.ToUInt16("0" & nrow.Item("PlaqueExtent").ToString, 2)
             ' The low byte describes the right side: bit 1 is O, bit 2 is R, and bits &H10 to &H40
             ' give extent 1 to 3. The left side uses the same layout shifted by 8 bits. Within a
             ' group, the highest set bit wins.
-            If (ureadrowq2_R_L_Both And &H1) > 0 Then newrow.PLEURAL_EXTENT_R = "O"
-            If (ureadrowq2_R_L_Both And &H2) > 0 Then newrow.PLEURAL_EXTENT_R = "R"
-            If (ureadrowq2_R_L_Both And &H10) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "1"
-            If (ureadrowq2_R_L_Both And &H20) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "2"
-            If (ureadrowq2_R_L_Both And &H40) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "3"
+            If (uPlaqueExtent And &H1) > 0 Then newrow.PLEURAL_EXTENT_R = "O"
+            If (uPlaqueExtent And &H2) > 0 Then newrow.PLEURAL_EXTENT_R = "R"
+            If (uPlaqueExtent And &H10) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "1"
+            If (uPlaqueExtent And &H20) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "2"
+            If (uPlaqueExtent And &H40) > 0 Then newrow.PLEURAL_EXTENT_R_123 = "3"
 
-            If (ureadrowq2_R_L_Both And &H100) > 0 Then newrow.PLEURAL_EXTENT_L = "O"
-            If (ureadrowq2_R_L_Both And &H200) > 0 Then newrow.PLEURAL_EXTENT_L = "L"
-            If (ureadrowq2_R_L_Both And &H1000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "1"
-            If (ureadrowq2_R_L_Both And &H2000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "2"
-            If (ureadrowq2_R_L_Both And &H4000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "3"
+            If (uPlaqueExtent And &H100) > 0 Then newrow.PLEURAL_EXTENT_L = "O"
+            If (uPlaqueExtent And &H200) > 0 Then newrow.PLEURAL_EXTENT_L = "L"
+            If (uPlaqueExtent And &H1000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "1"
+            If (uPlaqueExtent And &H2000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "2"
+            If (uPlaqueExtent And &H4000) > 0 Then newrow.PLEURAL_EXTENT_L_123 = "3"
 
-            Dim upscr As UInt16 = Convert.ToUInt16("0" & nrow.Item("PlaqueWidth").ToString, 2)
+            Dim uPlaqueWidth As UInt16 = Convert.ToUInt16("0" & nrow.Item("PlaqueWidth").ToString, 2)
             ' Same right/left byte layout as plaque extent, with width letters A to C in place of
             ' 1 to 3.
-            If (upscr And &H1) > 0 Then newrow.PLEURAL_WIDTH_R = "O"
-            If (upscr And &H2) > 0 Then newrow.PLEURAL_WIDTH_R = "R"
-            If (upscr And &H10) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "A"
-            If (upscr And &H20) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "B"
-            If (upscr And &H40) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "C"
-            If (upscr And &H100) > 0 Then newrow.PLEURAL_WIDTH_L = "O"
-            If (upscr And &H200) > 0 Then newrow.PLEURAL_WIDTH_L = "L"
-            If (upscr And &H1000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "A"
-            If (upscr And &H2000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "B"
-            If (upscr And &H4000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "C"
+            If (uPlaqueWidth And &H1) > 0 Then newrow.PLEURAL_WIDTH_R = "O"
+            If (uPlaqueWidth And &H2) > 0 Then newrow.PLEURAL_WIDTH_R = "R"
+            If (uPlaqueWidth And &H10) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "A"
+            If (uPlaqueWidth And &H20) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "B"
+            If (uPlaqueWidth And &H40) > 0 Then newrow.PLEURAL_WIDTH_R_ABC = "C"
+            If (uPlaqueWidth And &H100) > 0 Then newrow.PLEURAL_WIDTH_L = "O"
+            If (uPlaqueWidth And &H200) > 0 Then newrow.PLEURAL_WIDTH_L = "L"
+            If (uPlaqueWidth And &H1000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "A"
+            If (uPlaqueWidth And &H2000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "B"
+            If (uPlaqueWidth And &H4000) > 0 Then newrow.PLEURAL_WIDTH_L_ABC = "C"
 
-            ureadrowq3_R_L_Both = Convert.ToUInt16("0" & nrow.Item("CostophrenicAngleOblit").ToString, 2)
+            uCostophrenicAngle = Convert.ToUInt16("0" & nrow.Item("CostophrenicAngleOblit").ToString, 2)
             ' 1 maps to N, 2 to R and 4 to L. When both R and L are set, the result is "RL", so
             ' the combined test must run last.
-            If (ureadrowq3_R_L_Both And &H1) > 0 Then newrow.Q3C = "N"
-            If (ureadrowq3_R_L_Both And &H2) > 0 Then newrow.Q3C = "R"
-            If (ureadrowq3_R_L_Both And &H4) > 0 Then newrow.Q3C = "L"
+            If (uCostophrenicAngle And &H1) > 0 Then newrow.Q3C = "N"
+            If (uCostophrenicAngle And &H2) > 0 Then newrow.Q3C = "R"
+            If (uCostophrenicAngle And &H4) > 0 Then newrow.Q3C = "L"
 
-            If ((ureadrowq3_R_L_Both And &H2) > 0 And (ureadrowq3_R_L_Both And &H4) > 0) Then newrow.Q3C = "RL"
+            If ((uCostophrenicAngle And &H2) > 0 And (uCostophrenicAngle And &H4) > 0) Then newrow.Q3C = "RL"
 
             ' Diffuse thickening uses only the profile and face groups of the site layout.
             ' Diaphragm and other-site bits, if present, are ignored.
-            ureadrowq3_R_L_Both_Diffuse = Convert.ToUInt16("0" & nrow.Item("PleuralThickeningSites").ToString, 2)
-            If (ureadrowq3_R_L_Both_Diffuse And &H1) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "O"
-            If (ureadrowq3_R_L_Both_Diffuse And &H2) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "R"
-            If (ureadrowq3_R_L_Both_Diffuse And &H4) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "L"
+            uThickeningSites = Convert.ToUInt16("0" & nrow.Item("PleuralThickeningSites").ToString, 2)
+            If (uThickeningSites And &H1) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "O"
+            If (uThickeningSites And &H2) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "R"
+            If (uThickeningSites And &H4) > 0 Then newrow.DIFFUSE_SITE_PROFILE = "L"
 
-            If ((ureadrowq3_R_L_Both_Diffuse And &H4) > 0 And (ureadrowq3_R_L_Both_Diffuse And &H2) > 0) Then newrow.DIFFUSE_SITE_PROFILE = "RL"
+            If ((uThickeningSites And &H4) > 0 And (uThickeningSites And &H2) > 0) Then newrow.DIFFUSE_SITE_PROFILE = "RL"
 
-            If (ureadrowq3_R_L_Both_Diffuse And &H10) > 0 Then newrow.DIFFUSE_SITE_FACE = "O"
-            If (ureadrowq3_R_L_Both_Diffuse And &H20) > 0 Then newrow.DIFFUSE_SITE_FACE = "R"
-            If (ureadrowq3_R_L_Both_Diffuse And &H40) > 0 Then newrow.DIFFUSE_SITE_FACE = "L"
-            If ((ureadrowq3_R_L_Both_Diffuse And &H40) > 0 And (ureadrowq3_R_L_Both_Diffuse And &H20) > 0) Then newrow.DIFFUSE_SITE_FACE = "RL"
+            If (uThickeningSites And &H10) > 0 Then newrow.DIFFUSE_SITE_FACE = "O"
+            If (uThickeningSites And &H20) > 0 Then newrow.DIFFUSE_SITE_FACE = "R"
+            If (uThickeningSites And &H40) > 0 Then newrow.DIFFUSE_SITE_FACE = "L"
+            If ((uThickeningSites And &H40) > 0 And (uThickeningSites And &H20) > 0) Then newrow.DIFFUSE_SITE_FACE = "RL"
 
-            ureadrowq2 = Convert.ToUInt16("0" & nrow.Item("ThickenCalcificationSites").ToString, 2)
-            If (ureadrowq2 And &H1) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "O"
-            If (ureadrowq2 And &H2) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "R"
-            If (ureadrowq2 And &H4) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "L"
-            If ((ureadrowq2 And &H4) > 0 And (ureadrowq2 And &H2) > 0) Then newrow.DIFFUSE_CALC_PROFILE = "RL"
+            uCalcificationSites = Convert.ToUInt16("0" & nrow.Item("ThickenCalcificationSites").ToString, 2)
+            If (uCalcificationSites And &H1) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "O"
+            If (uCalcificationSites And &H2) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "R"
+            If (uCalcificationSites And &H4) > 0 Then newrow.DIFFUSE_CALC_PROFILE = "L"
+            If ((uCalcificationSites And &H4) > 0 And (uCalcificationSites And &H2) > 0) Then newrow.DIFFUSE_CALC_PROFILE = "RL"
 
-            If (ureadrowq2 And &H10) > 0 Then newrow.DIFFUSE_CALC_FACE = "O"
-            If (ureadrowq2 And &H20) > 0 Then newrow.DIFFUSE_CALC_FACE = "R"
-            If (ureadrowq2 And &H40) > 0 Then newrow.DIFFUSE_CALC_FACE = "L"
-            If ((ureadrowq2 And &H40) > 0 And (ureadrowq2 And &H20) > 0) Then newrow.DIFFUSE_CALC_FACE = "RL"
+            If (uCalcificationSites And &H10) > 0 Then newrow.DIFFUSE_CALC_FACE = "O"
+            If (uCalcificationSites And &H20) > 0 Then newrow.DIFFUSE_CALC_FACE = "R"
+            If (uCalcificationSites And &H40) > 0 Then newrow.DIFFUSE_CALC_FACE = "L"
+            If ((uCalcificationSites And &H40) > 0 And (uCalcificationSites And &H20) > 0) Then newrow.DIFFUSE_CALC_FACE = "RL"
 
 
-            Dim umpcr As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningExtent").ToString, 2)
+            Dim uThickeningExtent As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningExtent").ToString, 2)
             ' Right/left byte layout as for plaque extent, applied to diffuse thickening.
-            If (umpcr And &H1) > 0 Then newrow.DIFFUSE_EXTENT_R = "O"
-            If (umpcr And &H2) > 0 Then newrow.DIFFUSE_EXTENT_R = "R"
-            If (umpcr And &H10) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "1"
-            If (umpcr And &H20) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "2"
-            If (umpcr And &H40) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "3"
-            If (umpcr And &H100) > 0 Then newrow.DIFFUSE_EXTENT_L = "O"
-            If (umpcr And &H200) > 0 Then newrow.DIFFUSE_EXTENT_L = "L"
-            If (umpcr And &H1000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "1"
-            If (umpcr And &H2000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "2"
-            If (umpcr And &H4000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "3"
+            If (uThickeningExtent And &H1) > 0 Then newrow.DIFFUSE_EXTENT_R = "O"
+            If (uThickeningExtent And &H2) > 0 Then newrow.DIFFUSE_EXTENT_R = "R"
+            If (uThickeningExtent And &H10) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "1"
+            If (uThickeningExtent And &H20) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "2"
+            If (uThickeningExtent And &H40) > 0 Then newrow.DIFFUSE_EXTENT_R_123 = "3"
+            If (uThickeningExtent And &H100) > 0 Then newrow.DIFFUSE_EXTENT_L = "O"
+            If (uThickeningExtent And &H200) > 0 Then newrow.DIFFUSE_EXTENT_L = "L"
+            If (uThickeningExtent And &H1000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "1"
+            If (uThickeningExtent And &H2000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "2"
+            If (uThickeningExtent And &H4000) > 0 Then newrow.DIFFUSE_EXTENT_L_123 = "3"
 
 
-            Dim umpcrwidth As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningWidth").ToString, 2)
-            If (umpcrwidth And &H1) > 0 Then newrow.DIFFUSE_WIDTH_R = "O"
-            If (umpcrwidth And &H2) > 0 Then newrow.DIFFUSE_WIDTH_R = "R"
-            If (umpcrwidth And &H10) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "A"
-            If (umpcrwidth And &H20) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "B"
-            If (umpcrwidth And &H40) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "C"
-            If (umpcrwidth And &H100) > 0 Then newrow.DIFFUSE_WIDTH_L = "O"
-            If (umpcrwidth And &H200) > 0 Then newrow.DIFFUSE_WIDTH_L = "L"
-            If (umpcrwidth And &H1000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "A"
-            If (umpcrwidth And &H2000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "B"
-            If (umpcrwidth And &H4000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "C"
+            Dim uThickeningWidth As UInt16 = Convert.ToUInt16("0" & nrow.Item("ThickeningWidth").ToString, 2)
+            If (uThickeningWidth And &H1) > 0 Then newrow.DIFFUSE_WIDTH_R = "O"
+            If (uThickeningWidth And &H2) > 0 Then newrow.DIFFUSE_WIDTH_R = "R"
+            If (uThickeningWidth And &H10) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "A"
+            If (uThickeningWidth And &H20) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "B"
+            If (uThickeningWidth And &H40) > 0 Then newrow.DIFFUSE_WIDTH_R_ABC = "C"
+            If (uThickeningWidth And &H100) > 0 Then newrow.DIFFUSE_WIDTH_L = "O"
+            If (uThickeningWidth And &H200) > 0 Then newrow.DIFFUSE_WIDTH_L = "L"
+            If (uThickeningWidth And &H1000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "A"
+            If (uThickeningWidth And &H2000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "B"
+            If (uThickeningWidth And &H4000) > 0 Then newrow.DIFFUSE_WIDTH_L_ABC = "C"
 
 
             ' Coded like Q2A: 1 maps to Y, 0 to N and 2 to an empty string. A blank field or other
@@ -354,35 +354,35 @@ Partial Public Class frmMain
 
             ' UInt32 is needed because the symbol flags reach bit 27 (&H8000000). Each set bit
             ' yields "Y". Clear bits leave the column unassigned rather than "N".
-            Dim ubt As UInt32 = Convert.ToUInt32("0" & nrow.Item("OtherSymbols").ToString, 2)
-            If (ubt And &H1) > 0 Then newrow.OTHER_SYMBOLS_AA = "Y"
-            If (ubt And &H2) > 0 Then newrow.OTHER_SYMBOLS_AT = "Y"
-            If (ubt And &H4) > 0 Then newrow.OTHER_SYMBOLS_AX = "Y"
-            If (ubt And &H8) > 0 Then newrow.OTHER_SYMBOLS_BU = "Y"
-            If (ubt And &H10) > 0 Then newrow.OTHER_SYMBOLS_CA = "Y"
-            If (ubt And &H20) > 0 Then newrow.OTHER_SYMBOLS_CG = "Y"
-            If (ubt And &H40) > 0 Then newrow.OTHER_SYMBOLS_CN = "Y"
-            If (ubt And &H80) > 0 Then newrow.OTHER_SYMBOLS_CO = "Y"
-            If (ubt And &H100) > 0 Then newrow.OTHER_SYMBOLS_CP = "Y"
-            If (ubt And &H200) > 0 Then newrow.OTHER_SYMBOLS_CV = "Y"
-            If (ubt And &H400) > 0 Then newrow.OTHER_SYMBOLS_DI = "Y"
-            If (ubt And &H800) > 0 Then newrow.OTHER_SYMBOLS_EF = "Y"
-            If (ubt And &H1000) > 0 Then newrow.OTHER_SYMBOLS_EM = "Y"
-            If (ubt And &H2000) > 0 Then newrow.OTHER_SYMBOLS_ES = "Y"
-            If (ubt And &H4000) > 0 Then newrow.OTHER_SYMBOLS_FR = "Y"
-            If (ubt And &H8000) > 0 Then newrow.OTHER_SYMBOLS_HI = "Y"
-            If (ubt And &H10000) > 0 Then newrow.OTHER_SYMBOLS_HO = "Y"
-            If (ubt And &H20000) > 0 Then newrow.OTHER_SYMBOLS_ID = "Y"
-            If (ubt And &H40000) > 0 Then newrow.OTHER_SYMBOLS_IH = "Y"
-            If (ubt And &H80000) > 0 Then newrow.OTHER_SYMBOLS_KL = "Y"
-            If (ubt And &H100000) > 0 Then newrow.OTHER_SYMBOLS_ME = "Y"
-            If (ubt And &H200000) > 0 Then newrow.OTHER_SYMBOLS_PA = "Y"
-            If (ubt And &H400000) > 0 Then newrow.OTHER_SYMBOLS_PB = "Y"
-            If (ubt And &H800000) > 0 Then newrow.OTHER_SYMBOLS_PI = "Y"
-            If (ubt And &H1000000) > 0 Then newrow.OTHER_SYMBOLS_PX = "Y"
-            If (ubt And &H2000000) > 0 Then newrow.OTHER_SYMBOLS_RA = "Y"
-            If (ubt And &H4000000) > 0 Then newrow.OTHER_SYMBOLS_RP = "Y"
-            If (ubt And &H8000000) > 0 Then newrow.OTHER_SYMBOLS_TB = "Y"
+            Dim uOtherSymbols As UInt32 = Convert.ToUInt32("0" & nrow.Item("OtherSymbols").ToString, 2)
+            If (uOtherSymbols And &H1) > 0 Then newrow.OTHER_SYMBOLS_AA = "Y"
+            If (uOtherSymbols And &H2) > 0 Then newrow.OTHER_SYMBOLS_AT = "Y"
+            If (uOtherSymbols And &H4) > 0 Then newrow.OTHER_SYMBOLS_AX = "Y"
+            If (uOtherSymbols And &H8) > 0 Then newrow.OTHER_SYMBOLS_BU = "Y"
+            If (uOtherSymbols And &H10) > 0 Then newrow.OTHER_SYMBOLS_CA = "Y"
+            If (uOtherSymbols And &H20) > 0 Then newrow.OTHER_SYMBOLS_CG = "Y"
+            If (uOtherSymbols And &H40) > 0 Then newrow.OTHER_SYMBOLS_CN = "Y"
+            If (uOtherSymbols And &H80) > 0 Then newrow.OTHER_SYMBOLS_CO = "Y"
+            If (uOtherSymbols And &H100) > 0 Then newrow.OTHER_SYMBOLS_CP = "Y"
+            If (uOtherSymbols And &H200) > 0 Then newrow.OTHER_SYMBOLS_CV = "Y"
+            If (uOtherSymbols And &H400) > 0 Then newrow.OTHER_SYMBOLS_DI = "Y"
+            If (uOtherSymbols And &H800) > 0 Then newrow.OTHER_SYMBOLS_EF = "Y"
+            If (uOtherSymbols And &H1000) > 0 Then newrow.OTHER_SYMBOLS_EM = "Y"
+            If (uOtherSymbols And &H2000) > 0 Then newrow.OTHER_SYMBOLS_ES = "Y"
+            If (uOtherSymbols And &H4000) > 0 Then newrow.OTHER_SYMBOLS_FR = "Y"
+            If (uOtherSymbols And &H8000) > 0 Then newrow.OTHER_SYMBOLS_HI = "Y"
+            If (uOtherSymbols And &H10000) > 0 Then newrow.OTHER_SYMBOLS_HO = "Y"
+            If (uOtherSymbols And &H20000) > 0 Then newrow.OTHER_SYMBOLS_ID = "Y"
+            If (uOtherSymbols And &H40000) > 0 Then newrow.OTHER_SYMBOLS_IH = "Y"
+            If (uOtherSymbols And &H80000) > 0 Then newrow.OTHER_SYMBOLS_KL = "Y"
+            If (uOtherSymbols And &H100000) > 0 Then newrow.OTHER_SYMBOLS_ME = "Y"
+            If (uOtherSymbols And &H200000) > 0 Then newrow.OTHER_SYMBOLS_PA = "Y"
+            If (uOtherSymbols And &H400000) > 0 Then newrow.OTHER_SYMBOLS_PB = "Y"
+            If (uOtherSymbols And &H800000) > 0 Then newrow.OTHER_SYMBOLS_PI = "Y"
+            If (uOtherSymbols And &H1000000) > 0 Then newrow.OTHER_SYMBOLS_PX = "Y"
+            If (uOtherSymbols And &H2000000) > 0 Then newrow.OTHER_SYMBOLS_RA = "Y"
+            If (uOtherSymbols And &H4000000) > 0 Then newrow.OTHER_SYMBOLS_RP = "Y"
+            If (uOtherSymbols And &H8000000) > 0 Then newrow.OTHER_SYMBOLS_TB = "Y"
 
 
             ' A null status gives an empty string. The typed accessor is not used on a null value,
@@ -426,7 +426,7 @@ Partial Public Class frmMain
             ' True for any non-zero value, including bits above &H20000 that no disease column
             ' maps. So OTHER_DISEASES can be "Y" while every individual disease column stays
             ' unset.
-            If (uOt Or 0UL) > 0 Then
+            If uOt > 0 Then
                 newrow.OTHER_DISEASES = "Y"
             End If
 
