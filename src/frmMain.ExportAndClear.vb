@@ -2,8 +2,6 @@ Imports System.io
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub tsbtnParseReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnParseReports.Click
         Convert_AXT_BTests()
 
